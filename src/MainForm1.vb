@@ -33,9 +33,9 @@ Public Class MainForm1
 
     Private Sub CalculateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateButton.Click
 
-        ' Text that does not convert leaves that value at 0 and the calculation still runs. A zero
-        ' density or efficiency gives Infinity or NaN, not an error.
-        On Error Resume Next
+        ' Text that does not convert is reported and no new result is shown. A zero density or
+        ' efficiency gives Infinity or NaN, not an error.
+        On Error GoTo ConversionError
         Dim ExecutiveMassflowrate, ExecutiveDensity, ExecutivePressuerDrop, ExecutivePumpEfficiency, ExecutivePumpingPower As Double
 
         ExecutiveMassflowrate = massflowrateTextBox.Text
@@ -52,6 +52,9 @@ Public Class MainForm1
             ExecutivePumpingPower = ExecutiveMassflowrate * 0.453592 * (ExecutivePressuerDrop * 6.89476) / (ExecutiveDensity * 16.0185 * ExecutivePumpEfficiency) * 3412.14
         End If
         ResultsLabel1.Text = Format(ExecutivePumpingPower, "standard")
+        Exit Sub
+ConversionError:
+        MsgBox("An Error has occurred " & Err.Description, MsgBoxStyle.Critical)
 
     End Sub
 
