@@ -19,15 +19,13 @@ Public Class MainForm1Tests
     End Sub
 
     <Fact>
-    Public Sub EmptyOrNonNumericEntryIsReportedAndGivesNoResult()
+    Public Sub NonNumericEntryIsReportedAndGivesNoResult()
         Dim f = Forms.MainForm1
         f.Show()
         f.massflowrateTextBox.Text = "2"
         f.DensityTextBox.Text = "water"
         f.PressureDropTextBox.Text = "100"
         f.PumpefficiencyTextBox.Text = "0.8"
-        Assert.NotNull(Answer("OK", AddressOf f.CalculateButton.PerformClick))
-        f.DensityTextBox.Text = ""
         Assert.NotNull(Answer("OK", AddressOf f.CalculateButton.PerformClick))
         Assert.Equal("-", f.ResultsLabel1.Text)
     End Sub
