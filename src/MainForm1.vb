@@ -36,22 +36,22 @@ Public Class MainForm1
         ' Text that does not convert is reported and no new result is shown. A zero density or
         ' efficiency gives Infinity or NaN, not an error.
         On Error GoTo ConversionError
-        Dim ExecutiveMassflowrate, ExecutiveDensity, ExecutivePressuerDrop, ExecutivePumpEfficiency, ExecutivePumpingPower As Double
+        Dim MassFlowRate, Density, PressureDrop, PumpEfficiency, PumpingPower As Double
 
-        ExecutiveMassflowrate = massflowrateTextBox.Text
-        ExecutiveDensity = DensityTextBox.Text
-        ExecutivePressuerDrop = PressureDropTextBox.Text
-        ExecutivePumpEfficiency = PumpefficiencyTextBox.Text
+        MassFlowRate = massflowrateTextBox.Text
+        Density = DensityTextBox.Text
+        PressureDrop = PressureDropTextBox.Text
+        PumpEfficiency = PumpefficiencyTextBox.Text
 
         If SIUnitsRadioButton.Checked = True Then
             ' Example: 2 kg/s × 100 kPa / (1000 kg/m3 × 0.8) = 0.25 kW.
-            ExecutivePumpingPower = ExecutiveMassflowrate * ExecutivePressuerDrop / (ExecutiveDensity * ExecutivePumpEfficiency)
+            PumpingPower = MassFlowRate * PressureDrop / (Density * PumpEfficiency)
         Else
             ' Converts lb/s, psi and lb/ft3 to SI (0.453592, 6.89476, 16.0185), then kW to Btu/h
             ' (3412.14).
-            ExecutivePumpingPower = ExecutiveMassflowrate * 0.453592 * (ExecutivePressuerDrop * 6.89476) / (ExecutiveDensity * 16.0185 * ExecutivePumpEfficiency) * 3412.14
+            PumpingPower = MassFlowRate * 0.453592 * (PressureDrop * 6.89476) / (Density * 16.0185 * PumpEfficiency) * 3412.14
         End If
-        ResultsLabel1.Text = Format(ExecutivePumpingPower, "standard")
+        ResultsLabel1.Text = Format(PumpingPower, "standard")
         Exit Sub
 ConversionError:
         MsgBox("An Error has occurred " & Err.Description, MsgBoxStyle.Critical)
